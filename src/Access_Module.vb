@@ -25,6 +25,7 @@ Module Access_Module
 
         Try
 
+            Directory.CreateDirectory("\SysMate_Backup")
             Dim xfile As System.IO.StreamWriter
             ' A leading backslash roots the path at the current drive, so "C:\a\notes.txt" is
             ' saved as "\SysMate_Backup\notes.txt.cxf", replacing any earlier backup.
