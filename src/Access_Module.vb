@@ -21,7 +21,7 @@ Module Access_Module
         
     End Function
 
-    Sub WriteFileProperty(Optional result As Boolean = True)
+    Sub WriteFileProperty(Optional ByRef result As Boolean = True)
 
         Try
 

@@ -26,11 +26,14 @@ Public Class SysMateTests
     End Sub
 
     <Fact>
-    Sub TooLongNameWritesNothingAndRaisesNothing()
+    Sub TooLongNameWritesNothingAndReportsFailure()
         Dim form = MainWindow()
         form.txtoriginal.Text = "/data/" & New String("a"c, 300)
         form.btnBackup.PerformClick()
         Assert.Empty(Directory.GetFiles("/SysMate_Backup", "aaaa*"))
+        Dim result As Boolean = True
+        Global.SysMate.Access_Module.WriteFileProperty(result)
+        Assert.False(result)
     End Sub
 
     <Fact>
