@@ -29,7 +29,7 @@ Module Access_Module
             Dim xfile As System.IO.StreamWriter
             ' A leading backslash roots the path at the current drive, so "C:\a\notes.txt" is
             ' saved as "\SysMate_Backup\notes.txt.cxf", replacing any earlier backup.
-            xfile = New System.IO.StreamWriter(("\SysMate_Backup\" & System.IO.Path.GetFileName(SysMate.txtoriginal.Text) & ".cxf"))
+            xfile = New System.IO.StreamWriter("\SysMate_Backup\" & System.IO.Path.GetFileName(SysMate.txtoriginal.Text) & ".cxf")
             xfile.Write(SysMate.txtoriginal.Text)
             xfile.Close()
             result = True
